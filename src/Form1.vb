@@ -15,7 +15,12 @@ Public Class Form1
         Dim CantInput As Integer = Convert.ToInt32(InpAgrCantidad.Value)
 
         'Prevenir duplicados
-        If Total.Contains(ProcInput) Then
+        If Total.Contains(ProcInput) Or Esperando.Exists(Function(x) x.Split("-")(0) = ProcInput) Then
+            Exit Sub
+        End If
+
+        'Proceso sin nombre o sin cantidad
+        If ProcInput = "" Or CantInput < 1 Then
             Exit Sub
         End If
 

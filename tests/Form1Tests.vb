@@ -47,6 +47,8 @@ Public Class Form1Tests
         Using f = Abrir()
             Assert.Empty(Iniciar(f, "A", 3))
             Assert.Empty(Iniciar(f, "A", 2))
+            Assert.Empty(Iniciar(f, "B", 0))
+            Assert.Empty(Iniciar(f, "", 1))
 
             Assert.Equal("A" & vbLf & "A" & vbLf & "A" & vbLf, Caja(f, "TxbTotal"))
             Assert.Equal("A" & vbLf, Caja(f, "TxbIniciados"))
@@ -63,6 +65,22 @@ Public Class Form1Tests
             Assert.Equal("A" & vbLf, Caja(f, "TxbIniciados"))
             Assert.Equal("B-1" & vbLf, Caja(f, "TxbEspera"))
             Assert.Equal("Total: 20", Caja(f, "LblTotal"))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub IniciarProceso_QueYaEspera_NoSeIniciaDosVeces()
+        Using f = Abrir()
+            Iniciar(f, "A", 10)
+            Iniciar(f, "B", 10)
+            Iniciar(f, "C", 15)
+            Finalizar(f, "A")
+
+            Assert.Empty(Iniciar(f, "C", 5))
+
+            Assert.Equal("B" & vbLf, Caja(f, "TxbIniciados"))
+            Assert.Equal("C-15" & vbLf, Caja(f, "TxbEspera"))
+            Assert.Equal("Total: 10", Caja(f, "LblTotal"))
         End Using
     End Sub
 
