@@ -74,19 +74,19 @@ Public Class Form1
                 ' queued.
                 Dim nSplit() As String = nVal.Split("-")
                 Dim nCant As Integer
-                Integer.TryParse(nSplit.GetValue(1), nCant)
+                Integer.TryParse(nSplit(1), nCant)
 
                 ' Total.Count grows as entries start here, so each later candidate sees the slots
                 ' already taken.
                 If Not nCant + Total.Count > 20 Then
                     Esperando.Remove(nVal)
-                    Ejecutando.Add(nSplit.GetValue(0))
-                    If Terminado.Contains(nSplit.GetValue(0)) Then
-                        Terminado.Remove(nSplit.GetValue(0))
+                    Ejecutando.Add(nSplit(0))
+                    If Terminado.Contains(nSplit(0)) Then
+                        Terminado.Remove(nSplit(0))
                     End If
 
                     For j = 1 To nCant
-                        Total.Add(nSplit.GetValue(0))
+                        Total.Add(nSplit(0))
                     Next
                 End If
             Next
